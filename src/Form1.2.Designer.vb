@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents txtAn15 As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents txtAn8 As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkDin9 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDin8 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDin7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDin6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDin5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDin4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDin3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDin2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDin1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDin10 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkFLT7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT28 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT21 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT14 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT27 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT20 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT13 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT26 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT19 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT12 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT32 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT25 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT18 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT11 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT31 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT24 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT17 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT10 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT30 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT23 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT16 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT9 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT29 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT22 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLT15 As System.Windows.Forms.CheckBox
+End Class
