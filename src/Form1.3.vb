@@ -34,7 +34,8 @@ Partial Public Class Form1
 
         '*****the simulator can only work on "VCOM2"
 
-        System.Environment.CurrentDirectory = "D:\Project\CANBus_Simulator\pc_software\PC_CAN_Simulator\PC_CAN_Simulator\bin\Debug"
+        ' The simulator folder is a setting: CANSIMULATOR_DIR names it, else this default.
+        System.Environment.CurrentDirectory = If(System.Environment.GetEnvironmentVariable("CANSIMULATOR_DIR"), "D:\Project\CANBus_Simulator\pc_software\PC_CAN_Simulator\PC_CAN_Simulator\bin\Debug")
         ' The simulator gets the port name and then two paths, each wrapped in quotes so a path
         ' with spaces stays one argument.
         MySimulatorInstance.StartInfo = New System.Diagnostics.ProcessStartInfo("CANSimulator.exe", "VCOM2 """ & "C:\Users\TestUser\Desktop\test_can\test2" & """ """ & "C:\Users\TestUser\Desktop\test_can\test7" & """ ")

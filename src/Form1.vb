@@ -149,16 +149,14 @@ Partial Public Class Form1
     Dim DebugFrmSimulator_old As InDebugInforStru
 
     ''' <summary>
-    ''' SyncLock accepts only a reference that is not Nothing. This String field is Nothing until
-    ''' something assigns it, and SyncLock on Nothing throws ArgumentNullException. Assigning a
-    ''' different string later changes which object later SyncLock blocks wait on.
+    ''' SyncLock accepts only a reference that is not Nothing, so this String field is given one
+    ''' here. Assigning a different string later changes which object later SyncLock blocks wait on.
     ''' </summary>
-    Dim SyncLockReceved As String
+    Dim SyncLockReceved As String = "SyncLockReceved"
     ''' <summary>
-    ''' This field stays Nothing until a Process is assigned, and reading any member before then
-    ''' throws NullReferenceException. Process implements IDisposable, so each instance stored here
-    ''' holds an operating-system handle until it is disposed.
+    ''' The Process that Form1_Load starts the simulator with. Process implements IDisposable, so
+    ''' each instance stored here holds an operating-system handle until it is disposed.
     ''' </summary>
-    Dim MySimulatorInstance As System.Diagnostics.Process
+    Dim MySimulatorInstance As New System.Diagnostics.Process
 
 End Class

@@ -1,0 +1,56 @@
+' Shows Form1 as the program does, with the stand-in simulator from the tests' own folder, and can
+' give the form a port of the test's own, whose far end the test reads and writes.
+Friend Class ShownForm
+    Implements IDisposable
+
+    Public ReadOnly Form As Form1
+    Public ReadOnly FarEnd As VRSerialPort
+
+    Public Sub New(Optional ownPort As Boolean = True)
+        Environment.SetEnvironmentVariable("CANSIMULATOR_DIR", AppDomain.CurrentDomain.BaseDirectory)
+        Form = New Form1()
+        Form.Show()
+        If ownPort Then
+            Form.VrSerialPort1.Close()
+            Form.VrSerialPort1 = New VRSerialPort With {.PortName = "VCOMTEST", .Side = "S"}
+            Form.VrSerialPort1.Open()
+            FarEnd = New VRSerialPort With {.PortName = "VCOMTEST", .Side = "M"}
+            FarEnd.Open()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Runs the form's events until the condition holds or the time is up.
+    ''' </summary>
+    Public Function WaitFor(condition As Func(Of Boolean), Optional milliseconds As Integer = 5000) As Boolean
+        Dim watch = Diagnostics.Stopwatch.StartNew()
+        Do
+            Application.DoEvents()
+            If condition() Then Return True
+            Thread.Sleep(10)
+        Loop While watch.ElapsedMilliseconds < milliseconds
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' The next bytes the form sent, once that many have come.
+    ''' </summary>
+    Public Function Sent(count As Integer) As Byte()
+        Assert.True(WaitFor(Function() FarEnd.BytesToRead >= count), "the form sent fewer than " & count & " bytes")
+        Return Enumerable.Range(0, count).Select(Function(i) CByte(FarEnd.ReadByte())).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Writes the bytes to the form, with their 16-bit sum added low byte first unless a sum is given.
+    ''' </summary>
+    Public Sub Receive(frame As Byte(), Optional sum As Integer = -1)
+        If sum < 0 Then sum = frame.Sum(Function(b) CInt(b))
+        Dim bytes = frame.Concat({CByte(sum And 255), CByte(sum >> 8 And 255)}).ToArray()
+        FarEnd.Write(bytes, 0, bytes.Length)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not Form.IsDisposed Then Form.Close()
+        If FarEnd IsNot Nothing Then FarEnd.Close()
+    End Sub
+End Class
