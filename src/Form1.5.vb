@@ -160,12 +160,11 @@ Partial Public Class Form1
 
         Dim j As Integer
 
-        Dim test As InDataInforStru
-        Dim ss As InDebugInforStru
+        ' The frame being read is Static too, since a frame may arrive over several calls.
+        Static test As InDataInforStru
         ' These 32-entry arrays take the debug values before the checksum is known, and they are
-        ' new on each call.
-        ss.Debug = New UInt16(31) {}
-        ss.DebugSng = New Single(31) {}
+        ' made once, on the first call.
+        Static ss As InDebugInforStru = New InDebugInforStru With {.Debug = New UInt16(31) {}, .DebugSng = New Single(31) {}}
 
         ' Each pass reads at most one byte, and the loop ends when the port buffer is empty, even
         ' in the middle of a frame.

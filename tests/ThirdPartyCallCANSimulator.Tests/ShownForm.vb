@@ -5,13 +5,15 @@ Friend Class ShownForm
 
     Public ReadOnly Form As Form1
     Public ReadOnly FarEnd As VRSerialPort
+    ' The form's own port, kept open for the simulator until the form has closed.
+    Private ReadOnly SimulatorPort As VRSerialPort
 
     Public Sub New(Optional ownPort As Boolean = True)
         Environment.SetEnvironmentVariable("CANSIMULATOR_DIR", AppDomain.CurrentDomain.BaseDirectory)
         Form = New Form1()
         Form.Show()
         If ownPort Then
-            Form.VrSerialPort1.Close()
+            SimulatorPort = Form.VrSerialPort1
             Form.VrSerialPort1 = New VRSerialPort With {.PortName = "VCOMTEST", .Side = "S"}
             Form.VrSerialPort1.Open()
             FarEnd = New VRSerialPort With {.PortName = "VCOMTEST", .Side = "M"}
@@ -52,5 +54,6 @@ Friend Class ShownForm
     Public Sub Dispose() Implements IDisposable.Dispose
         If Not Form.IsDisposed Then Form.Close()
         If FarEnd IsNot Nothing Then FarEnd.Close()
+        If SimulatorPort IsNot Nothing Then SimulatorPort.Close()
     End Sub
 End Class
