@@ -153,14 +153,12 @@ Public Class IncomingFrameTests
     Public Sub FramesThatArriveInTwoPiecesAreReadRight()
         Using shown As New ShownForm()
             Dim form = shown.Form
-            Dim bytes = Status.Concat({CByte(7), CByte(1)}).ToArray()
+            Dim bytes = ShownForm.WithSum(Status)
             shown.FarEnd.Write(bytes, 0, 3)
             shown.WaitFor(Function() False, 300)
             shown.FarEnd.Write(bytes, 3, bytes.Length - 3)
             Assert.True(shown.WaitFor(Function() FaultsShown(form)))
-            Dim debug = DebugFrame()
-            Dim sum = debug.Sum(Function(b) CInt(b))
-            bytes = debug.Concat({CByte(sum And 255), CByte(sum >> 8)}).ToArray()
+            bytes = ShownForm.WithSum(DebugFrame())
             ' The first piece ends inside the UInt16 1234 and the second inside the Single 3.14159.
             shown.FarEnd.Write(bytes, 0, 2)
             shown.WaitFor(Function() False, 300)

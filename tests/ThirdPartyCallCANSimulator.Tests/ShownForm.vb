@@ -43,11 +43,18 @@ Friend Class ShownForm
     End Function
 
     ''' <summary>
-    ''' Writes the bytes to the form, with their 16-bit sum added low byte first unless a sum is given.
+    ''' The bytes with their 16-bit sum added low byte first, unless a sum is given.
+    ''' </summary>
+    Public Shared Function WithSum(frame As Byte(), Optional sum As Integer = -1) As Byte()
+        If sum < 0 Then sum = frame.Sum(Function(b) CInt(b))
+        Return frame.Concat({CByte(sum And 255), CByte(sum >> 8 And 255)}).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Writes the frame to the form, with its sum as WithSum adds it.
     ''' </summary>
     Public Sub Receive(frame As Byte(), Optional sum As Integer = -1)
-        If sum < 0 Then sum = frame.Sum(Function(b) CInt(b))
-        Dim bytes = frame.Concat({CByte(sum And 255), CByte(sum >> 8 And 255)}).ToArray()
+        Dim bytes = WithSum(frame, sum)
         FarEnd.Write(bytes, 0, bytes.Length)
     End Sub
 
