@@ -30,16 +30,22 @@ Partial Public Class Form1
         Catch ex As Exception
             MsgBox(ex.Message)
             Application.Exit()
+            Exit Sub
         End Try
 
         '*****the simulator can only work on "VCOM2"
 
-        ' The simulator folder is a setting: CANSIMULATOR_DIR names it, else this default.
-        System.Environment.CurrentDirectory = If(System.Environment.GetEnvironmentVariable("CANSIMULATOR_DIR"), "D:\Project\CANBus_Simulator\pc_software\PC_CAN_Simulator\PC_CAN_Simulator\bin\Debug")
-        ' The simulator gets the port name and then two paths, each wrapped in quotes so a path
-        ' with spaces stays one argument.
-        MySimulatorInstance.StartInfo = New System.Diagnostics.ProcessStartInfo("CANSimulator.exe", "VCOM2 """ & "C:\Users\TestUser\Desktop\test_can\test2" & """ """ & "C:\Users\TestUser\Desktop\test_can\test7" & """ ")
-        MySimulatorInstance.Start()
+        ' The simulator folder is a setting: CANSIMULATOR_DIR names it, else this default. A missing
+        ' folder or simulator is shown, and the form still opens.
+        Try
+            System.Environment.CurrentDirectory = If(System.Environment.GetEnvironmentVariable("CANSIMULATOR_DIR"), "D:\Project\CANBus_Simulator\pc_software\PC_CAN_Simulator\PC_CAN_Simulator\bin\Debug")
+            ' The simulator gets the port name and then two paths, each wrapped in quotes so a path
+            ' with spaces stays one argument.
+            MySimulatorInstance.StartInfo = New System.Diagnostics.ProcessStartInfo("CANSimulator.exe", "VCOM2 """ & "C:\Users\TestUser\Desktop\test_can\test2" & """ """ & "C:\Users\TestUser\Desktop\test_can\test7" & """ ")
+            MySimulatorInstance.Start()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
 
         ' The current and previous copies start out equal, both zero.
         DataFrmSimulator.DeviceNo = 0

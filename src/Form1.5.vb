@@ -18,8 +18,13 @@ Partial Public Class Form1
         Dim myTextValue As Single
 
         ' The text is converted to Single using the current culture. Empty or non-numeric text
-        ' throws InvalidCastException here, before anything is sent.
-        myTextValue = sender.Text
+        ' throws InvalidCastException here: its message is shown and nothing is sent.
+        Try
+            myTextValue = sender.Text
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
 
 
         ' Box N sends channel N-1, because channels are zero-based.

@@ -142,11 +142,15 @@ Partial Public Class Form1
     ''' instance, and later changes show through both fields.
     ''' </summary>
     Dim DataFrmSimulator_old As InDataInforStru
-    Dim DebugFrmSimulator As InDebugInforStru
+    ''' <summary>
+    ''' The timer ticks from the form's creation, also while Load shows a message, so both debug
+    ''' copies get their 32-entry arrays here, before the first tick.
+    ''' </summary>
+    Dim DebugFrmSimulator As New InDebugInforStru With {.Debug = New UShort(31) {}, .DebugSng = New Single(31) {}}
     ''' <summary>
     ''' The copy-or-share rule for the data pair applies here as well.
     ''' </summary>
-    Dim DebugFrmSimulator_old As InDebugInforStru
+    Dim DebugFrmSimulator_old As New InDebugInforStru With {.Debug = New UShort(31) {}, .DebugSng = New Single(31) {}}
 
     ''' <summary>
     ''' SyncLock accepts only a reference that is not Nothing, so this String field is given one

@@ -14,6 +14,15 @@ Public Class Form1Tests
             Assert.True(simulator.WaitForExit(5000), "the simulator still runs")
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Job1_AMissingSimulatorFolderIsShownAndTheFormStaysOpen()
+        Using shown As New ShownForm(ownPort:=False, simulatorDir:=IO.Path.Combine(IO.Path.GetTempPath(), "no such folder"))
+            shown.WaitFor(Function() False, 1000)
+            Assert.Equal(1, shown.MessagesShown)
+            Assert.True(shown.Form.Visible, "the form did not stay open")
+        End Using
+    End Sub
 End Class
 
 Public Class OutgoingFrameTests
@@ -47,12 +56,13 @@ Public Class OutgoingFrameTests
     End Sub
 
     <Fact>
-    Public Sub Job5_TextThatIsNotANumberThrowsBeforeAnythingIsSent()
+    Public Sub Job5_TextThatIsNotANumberIsShownAndNothingIsSent()
         Using shown As New ShownForm()
             Dim form = shown.Form
             form.txtAn1.Text = "volts"
             form.txtAn1.Focus()
-            Assert.Throws(Of InvalidCastException)(Sub() form.txtAn2.Focus())
+            form.txtAn2.Focus()
+            Assert.Equal(1, shown.MessagesShown)
             Assert.False(shown.WaitFor(Function() shown.FarEnd.BytesToRead > 0, 500))
         End Using
     End Sub

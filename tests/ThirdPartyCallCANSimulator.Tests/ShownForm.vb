@@ -7,9 +7,15 @@ Friend Class ShownForm
     Public ReadOnly FarEnd As VRSerialPort
     ' The form's own port, kept open for the simulator until the form has closed.
     Private ReadOnly SimulatorPort As VRSerialPort
+    ' Closes each message box (a modal form) on its second look at it, so the box stands through a
+    ' tick of the form's timer, and counts them.
+    Private WithEvents Closer As New Windows.Forms.Timer With {.Interval = 300}
+    Private ReadOnly Seen As New List(Of Form)
+    Public MessagesShown As Integer
 
-    Public Sub New(Optional ownPort As Boolean = True)
-        Environment.SetEnvironmentVariable("CANSIMULATOR_DIR", AppDomain.CurrentDomain.BaseDirectory)
+    Public Sub New(Optional ownPort As Boolean = True, Optional simulatorDir As String = Nothing)
+        Environment.SetEnvironmentVariable("CANSIMULATOR_DIR", If(simulatorDir, AppDomain.CurrentDomain.BaseDirectory))
+        Closer.Start()
         Form = New Form1()
         Form.Show()
         If ownPort Then
@@ -58,8 +64,20 @@ Friend Class ShownForm
         FarEnd.Write(bytes, 0, bytes.Length)
     End Sub
 
+    Private Sub Closer_Tick(sender As Object, e As EventArgs) Handles Closer.Tick
+        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+            If Seen.Contains(box) Then
+                box.Close()
+            Else
+                Seen.Add(box)
+                MessagesShown += 1
+            End If
+        Next
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If Not Form.IsDisposed Then Form.Close()
+        Closer.Dispose()
         If FarEnd IsNot Nothing Then FarEnd.Close()
         If SimulatorPort IsNot Nothing Then SimulatorPort.Close()
     End Sub
