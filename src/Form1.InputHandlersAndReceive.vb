@@ -157,7 +157,7 @@ Partial Public Class Form1
         ' These Static locals keep the parse position, running sum, checksum and lead byte between
         ' DataReceived calls.
         Static MySimulaterSum As Integer = 0
-        Static dataCounter As Integer = 0
+        Static receivedChecksum As Integer = 0
         Static FirstData As Byte
         ' BytesDebug(0) serves every single-byte read, and all four slots together build one float
         ' of the debug frame.
@@ -166,10 +166,10 @@ Partial Public Class Form1
         Dim j As Integer
 
         ' The frame being read is Static too, since a frame may arrive over several calls.
-        Static test As InDataInforStru
+        Static dataBeingRead As InDataInforStru
         ' These 32-entry arrays take the debug values before the checksum is known, and they are
         ' made once, on the first call.
-        Static ss As InDebugInforStru = New InDebugInforStru With {.Debug = New UInt16(31) {}, .DebugSng = New Single(31) {}}
+        Static debugBeingRead As InDebugInforStru = New InDebugInforStru With {.Debug = New UInt16(31) {}, .DebugSng = New Single(31) {}}
 
         ' Each pass reads at most one byte, and the loop ends when the port buffer is empty, even
         ' in the middle of a frame.
@@ -185,57 +185,57 @@ Partial Public Class Form1
                 Select Case FirstData
                     Case 0 To 3
                         If myCurrentState = 1 Then
-                            test.DeviceNo = FirstData
+                            dataBeingRead.DeviceNo = FirstData
                             MySimulaterSum = FirstData
-                            test.FaultIn = VrSerialPort1.ReadByte
-                            MySimulaterSum += test.FaultIn
+                            dataBeingRead.FaultIn = VrSerialPort1.ReadByte
+                            MySimulaterSum += dataBeingRead.FaultIn
                         ElseIf myCurrentState = 2 Then
                             BytesDebug(0) = VrSerialPort1.ReadByte
                             ' Fault bits arrive little-endian over states 1 to 4, so bytes 34 12
                             ' 00 00 give &H1234.
-                            test.FaultIn += CUInt(BytesDebug(0)) << 8
+                            dataBeingRead.FaultIn += CUInt(BytesDebug(0)) << 8
                             MySimulaterSum += BytesDebug(0)
                         ElseIf myCurrentState = 3 Then
                             BytesDebug(0) = VrSerialPort1.ReadByte
-                            test.FaultIn += CUInt(BytesDebug(0)) << 16
+                            dataBeingRead.FaultIn += CUInt(BytesDebug(0)) << 16
                             MySimulaterSum += BytesDebug(0)
                         ElseIf myCurrentState = 4 Then
                             BytesDebug(0) = VrSerialPort1.ReadByte
-                            test.FaultIn += CUInt(BytesDebug(0)) << 24
+                            dataBeingRead.FaultIn += CUInt(BytesDebug(0)) << 24
                             MySimulaterSum += BytesDebug(0)
                         ElseIf myCurrentState = 5 Then
                             BytesDebug(0) = VrSerialPort1.ReadByte
                             ' Warning bits use the same little-endian layout over states 5 to 8,
                             ' starting fresh from their first byte.
-                            test.WarnIn = BytesDebug(0)
+                            dataBeingRead.WarnIn = BytesDebug(0)
                             MySimulaterSum += BytesDebug(0)
                         ElseIf myCurrentState = 6 Then
                             BytesDebug(0) = VrSerialPort1.ReadByte
-                            test.WarnIn += CUInt(BytesDebug(0)) << 8
+                            dataBeingRead.WarnIn += CUInt(BytesDebug(0)) << 8
                             MySimulaterSum += BytesDebug(0)
                         ElseIf myCurrentState = 7 Then
                             BytesDebug(0) = VrSerialPort1.ReadByte
-                            test.WarnIn += CUInt(BytesDebug(0)) << 16
+                            dataBeingRead.WarnIn += CUInt(BytesDebug(0)) << 16
                             MySimulaterSum += BytesDebug(0)
                         ElseIf myCurrentState = 8 Then
                             BytesDebug(0) = VrSerialPort1.ReadByte
-                            test.WarnIn += CUInt(BytesDebug(0)) << 24
+                            dataBeingRead.WarnIn += CUInt(BytesDebug(0)) << 24
                             MySimulaterSum += BytesDebug(0)
                         ElseIf myCurrentState = 9 Then
-                            dataCounter = VrSerialPort1.ReadByte
+                            receivedChecksum = VrSerialPort1.ReadByte
                         ElseIf myCurrentState = 10 Then
-                            dataCounter += VrSerialPort1.ReadByte << 8
+                            receivedChecksum += VrSerialPort1.ReadByte << 8
                             ' The sum covers the lead byte and the eight data bytes, cut to 16
                             ' bits, and the checksum arrives low byte first. For device 1 with
                             ' fault bytes 10 00 00 00 and warning bytes 02 00 00 00, the sum is
                             ' &H13, so the checksum bytes must be 13 00.
-                            If (MySimulaterSum And &HFFFF) = (dataCounter And &HFFFF) Then
+                            If (MySimulaterSum And &HFFFF) = (receivedChecksum And &HFFFF) Then
                                 SyncLock SyncLockReceved
                                     ' Only a frame whose checksum matches replaces the stored
                                     ' status; a failing frame is dropped with no error.
-                                    DataFrmSimulator.DeviceNo = test.DeviceNo
-                                    DataFrmSimulator.FaultIn = test.FaultIn
-                                    DataFrmSimulator.WarnIn = test.WarnIn
+                                    DataFrmSimulator.DeviceNo = dataBeingRead.DeviceNo
+                                    DataFrmSimulator.FaultIn = dataBeingRead.FaultIn
+                                    DataFrmSimulator.WarnIn = dataBeingRead.WarnIn
                                 End SyncLock
                             End If
                             ' Whether the checksum matched or not, the next byte is read as a lead
@@ -252,7 +252,7 @@ Partial Public Class Form1
                         ' The lead byte 255 counts in the sum, and in state 1 the first data byte
                         ' is also read below.
                         If myCurrentState = 1 Then
-                            ss.DeviceNo = FirstData
+                            debugBeingRead.DeviceNo = FirstData
                             MySimulaterSum = FirstData
                         End If
 
@@ -264,9 +264,9 @@ Partial Public Class Form1
                             BytesDebug(0) = VrSerialPort1.ReadByte
                             If (myCurrentState Mod 2) = 1 Then
 
-                                ss.Debug((myCurrentState - 1) \ 2) = BytesDebug(0)
+                                debugBeingRead.Debug((myCurrentState - 1) \ 2) = BytesDebug(0)
                             Else
-                                ss.Debug((myCurrentState - 1) \ 2) += CUShort(BytesDebug(0)) << 8
+                                debugBeingRead.Debug((myCurrentState - 1) \ 2) += CUShort(BytesDebug(0)) << 8
                             End If
 
                             MySimulaterSum += BytesDebug(0)
@@ -287,22 +287,22 @@ Partial Public Class Form1
                                 ' completes each one, so state 68 fills DebugSng(0) and 192 fills
                                 ' DebugSng(31). BitConverter uses the machine byte order, which is
                                 ' little-endian on x86.
-                                ss.DebugSng((myCurrentState - 65) \ 4) = BitConverter.ToSingle(BytesDebug, 0)
+                                debugBeingRead.DebugSng((myCurrentState - 65) \ 4) = BitConverter.ToSingle(BytesDebug, 0)
                             End If
 
                         ElseIf myCurrentState = 193 Then
-                            dataCounter = VrSerialPort1.ReadByte
+                            receivedChecksum = VrSerialPort1.ReadByte
                         ElseIf myCurrentState = 194 Then
-                            dataCounter += VrSerialPort1.ReadByte << 8
+                            receivedChecksum += VrSerialPort1.ReadByte << 8
                             ' A debug frame is copied only when the 16-bit sum over the lead byte
                             ' and all 192 data bytes matches.
-                            If (MySimulaterSum And &HFFFF) = (dataCounter And &HFFFF) Then
+                            If (MySimulaterSum And &HFFFF) = (receivedChecksum And &HFFFF) Then
                                 For j = 0 To 31
                                     SyncLock SyncLockReceved
-                                        DebugFrmSimulator.Debug(j) = ss.Debug(j)
+                                        DebugFrmSimulator.Debug(j) = debugBeingRead.Debug(j)
                                     End SyncLock
                                     SyncLock SyncLockReceved
-                                        DebugFrmSimulator.DebugSng(j) = ss.DebugSng(j)
+                                        DebugFrmSimulator.DebugSng(j) = debugBeingRead.DebugSng(j)
                                     End SyncLock
                                 Next j
 

@@ -176,7 +176,7 @@ Partial Public Class Form1
     ''' bytes, then a 16-bit checksum.
     ''' </summary>
     Private Sub TransmitSimulaterDinValue(ByVal DeviceNo As Byte)
-        Dim PackageOfFloatToTransmit(5) As Byte
+        Dim PackageOfDinToTransmit(5) As Byte
         Dim checksumDin As UInt32
 
         DinToSimulator.DeviceNo = DeviceNo
@@ -194,24 +194,24 @@ Partial Public Class Form1
         DinToSimulator.Din += IIf(chkDin9.Checked, 256, 0)
         DinToSimulator.Din += IIf(chkDin10.Checked, 512, 0)
 
-        PackageOfFloatToTransmit(0) = DinToSimulator.DeviceNo
-        checksumDin = PackageOfFloatToTransmit(0)
+        PackageOfDinToTransmit(0) = DinToSimulator.DeviceNo
+        checksumDin = PackageOfDinToTransmit(0)
 
-        PackageOfFloatToTransmit(1) = DinToSimulator.WhichType
-        checksumDin = checksumDin + PackageOfFloatToTransmit(1)
+        PackageOfDinToTransmit(1) = DinToSimulator.WhichType
+        checksumDin = checksumDin + PackageOfDinToTransmit(1)
         ' The 10 input bits need two bytes, so 513 is sent as 1 then 2.
-        PackageOfFloatToTransmit(2) = DinToSimulator.Din And 255
-        checksumDin = checksumDin + PackageOfFloatToTransmit(2)
-        PackageOfFloatToTransmit(3) = DinToSimulator.Din >> 8 And 255
-        checksumDin = checksumDin + PackageOfFloatToTransmit(3)
+        PackageOfDinToTransmit(2) = DinToSimulator.Din And 255
+        checksumDin = checksumDin + PackageOfDinToTransmit(2)
+        PackageOfDinToTransmit(3) = DinToSimulator.Din >> 8 And 255
+        checksumDin = checksumDin + PackageOfDinToTransmit(3)
 
         ' Four bytes add up to at most 1020, so the low 16 bits always hold the full sum.
-        PackageOfFloatToTransmit(4) = checksumDin And 255
-        PackageOfFloatToTransmit(5) = checksumDin >> 8 And 255
+        PackageOfDinToTransmit(4) = checksumDin And 255
+        PackageOfDinToTransmit(5) = checksumDin >> 8 And 255
 
         If VrSerialPort1.IsOpen Then
             Try
-                VrSerialPort1.Write(PackageOfFloatToTransmit, 0, 6)
+                VrSerialPort1.Write(PackageOfDinToTransmit, 0, 6)
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
