@@ -41,9 +41,6 @@ Partial Public Class Form1
         ElseIf sender Is txtAn4 Then
             Call TransmitSimulaterAnalogValue(cmbWhichDevice.SelectedIndex, 3, myTextValue)
 
-        ElseIf sender Is txtAn4 Then
-            Call TransmitSimulaterAnalogValue(cmbWhichDevice.SelectedIndex, 3, myTextValue)
-
         ElseIf sender Is txtAn5 Then
             Call TransmitSimulaterAnalogValue(cmbWhichDevice.SelectedIndex, 4, myTextValue)
 
