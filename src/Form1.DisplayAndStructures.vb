@@ -148,100 +148,68 @@ Partial Public Class Form1
                         ' Debug is UShort, so this gives lowercase hex without leading zeros. For
                         ' example, 4660 shows "1234", 255 shows "ff" and 0 shows "0".
                         lblDbg0.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 1
                         lblDbg1.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 2
                         lblDbg2.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 3
                         lblDbg3.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 4
                         lblDbg4.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 5
                         lblDbg5.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 6
                         lblDbg6.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 7
                         lblDbg7.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 8
                         lblDbg8.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 9
                         lblDbg9.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 10
                         lblDbg10.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 11
                         lblDbg11.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 12
                         lblDbg12.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 13
                         lblDbg13.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 14
                         lblDbg14.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 15
                         lblDbg15.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 16
                         lblDbg16.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 17
                         lblDbg17.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 18
                         lblDbg18.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 19
                         lblDbg19.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 20
                         lblDbg20.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 21
                         lblDbg21.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 22
                         lblDbg22.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 23
                         lblDbg23.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 24
                         lblDbg24.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 25
                         lblDbg25.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 26
                         lblDbg26.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 27
                         lblDbg27.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 28
                         lblDbg28.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 29
                         lblDbg29.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 30
                         lblDbg30.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                     Case 31
                         lblDbg31.Text = Convert.ToString(DebugFrmSimulator_old.Debug(old_index), 16)
-                        Exit Select
                 End Select
             End If
 
@@ -262,100 +230,68 @@ Partial Public Class Form1
                         ' "F2" rounds to two decimals with the current culture's separator. For
                         ' example, 3.14159 shows "3.14" and 2.5 shows "2.50".
                         lblDbgSng0.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 1
                         lblDbgSng1.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 2
                         lblDbgSng2.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 3
                         lblDbgSng3.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 4
                         lblDbgSng4.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 5
                         lblDbgSng5.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 6
                         lblDbgSng6.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 7
                         lblDbgSng7.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 8
                         lblDbgSng8.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 9
                         lblDbgSng9.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 10
                         lblDbgSng10.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 11
                         lblDbgSng11.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 12
                         lblDbgSng12.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 13
                         lblDbgSng13.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 14
                         lblDbgSng14.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 15
                         lblDbgSng15.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 16
                         lblDbgSng16.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 17
                         lblDbgSng17.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 18
                         lblDbgSng18.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 19
                         lblDbgSng19.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 20
                         lblDbgSng20.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 21
                         lblDbgSng21.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 22
                         lblDbgSng22.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 23
                         lblDbgSng23.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 24
                         lblDbgSng24.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 25
                         lblDbgSng25.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 26
                         lblDbgSng26.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 27
                         lblDbgSng27.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 28
                         lblDbgSng28.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 29
                         lblDbgSng29.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 30
                         lblDbgSng30.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                     Case 31
                         lblDbgSng31.Text = DebugFrmSimulator_old.DebugSng(old_index).ToString("F2")
-                        Exit Select
                 End Select
             End If
         Next 

@@ -96,7 +96,6 @@ Partial Public Class Form1
             End Try
         Else
             MsgBox("Please open virtual Serial Port firstly")
-            Exit Sub
         End If
     End Sub
 
@@ -172,7 +171,6 @@ Partial Public Class Form1
             End Try
         Else
             MsgBox("Please open virtual Serial Port firstly")
-            Exit Sub
         End If
     End Sub
 
