@@ -6,11 +6,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private components As System.ComponentModel.IContainer
-    ''' <summary>
-    ''' WithEvents lets methods in any part of this partial class bind to these controls through
-    ''' Handles clauses. Assigning a new instance to one of these fields moves those handlers to it,
-    ''' and setting a field to Nothing detaches them.
-    ''' </summary>
     Friend WithEvents cmbWhichDevice As System.Windows.Forms.ComboBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
@@ -20,10 +15,6 @@ Partial Public Class Form1
     ''' </summary>
     Friend WithEvents txtAn1 As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' The serial port is also declared WithEvents, so its events reach Handles methods in this
-    ''' class. Replacing the instance at run time rebinds those handlers to the new one.
-    ''' </summary>
     Friend WithEvents VrSerialPort1 As VirtualSerialPort.VRSerialPort
     Friend WithEvents txtAn28 As System.Windows.Forms.TextBox
     Friend WithEvents txtAn21 As System.Windows.Forms.TextBox
@@ -121,45 +112,28 @@ Partial Public Class Form1
     ''' </summary>
     Friend WithEvents tim4ReceivedData As System.Windows.Forms.Timer
 
-    ''' <summary>
-    ''' Dim at class level declares a Private field. These outgoing values are reachable only from
-    ''' Form1 itself, though that includes its other partial files.
-    ''' </summary>
     Dim AnalogToSimulator As OutAnalogInforStru
     Dim DinToSimulator As OutDinInforStru
     Dim FaultToSimulator As OutFaultInforStru
     Dim WarnToSimulator As OutWarnInforStru
     Dim CMDToSimulator As OutCMDStru
 
-    ''' <summary>
-    ''' This field and the debug field below are Private, as with the outgoing fields. They are
-    ''' reached only through Form1 code.
-    ''' </summary>
     Dim DataFrmSimulator As InDataInforStru
-    ''' <summary>
-    ''' This field has the same type as the current one. If that type is a Structure, assigning the
-    ''' current value here copies every member. If it is a Class, the assignment shares one
-    ''' instance, and later changes show through both fields.
-    ''' </summary>
     Dim DataFrmSimulator_old As InDataInforStru
     ''' <summary>
     ''' The timer ticks from the form's creation, also while Load shows a message, so both debug
     ''' copies get their 32-entry arrays here, before the first tick.
     ''' </summary>
     Dim DebugFrmSimulator As New InDebugInforStru With {.Debug = New UShort(31) {}, .DebugSng = New Single(31) {}}
-    ''' <summary>
-    ''' The copy-or-share rule for the data pair applies here as well.
-    ''' </summary>
     Dim DebugFrmSimulator_old As New InDebugInforStru With {.Debug = New UShort(31) {}, .DebugSng = New Single(31) {}}
 
     ''' <summary>
     ''' SyncLock accepts only a reference that is not Nothing, so this String field is given one
-    ''' here. Assigning a different string later changes which object later SyncLock blocks wait on.
+    ''' here.
     ''' </summary>
     Dim SyncLockReceved As String = "SyncLockReceved"
     ''' <summary>
-    ''' The Process that Form1_Load starts the simulator with. Process implements IDisposable, so
-    ''' each instance stored here holds an operating-system handle until it is disposed.
+    ''' The Process that Form1_Load starts the simulator with.
     ''' </summary>
     Dim MySimulatorInstance As New System.Diagnostics.Process
 
