@@ -55,12 +55,6 @@ Partial Public Class Form1
         DataFrmSimulator_old.FaultIn = 0
         DataFrmSimulator_old.WarnIn = 0
 
-        ' ReDim with an upper bound of 31 gives 32 entries, indexes 0 to 31, in each debug array.
-        ReDim DebugFrmSimulator.Debug(31)
-        ReDim DebugFrmSimulator_old.Debug(31)
-        ReDim DebugFrmSimulator.DebugSng(31)
-        ReDim DebugFrmSimulator_old.DebugSng(31)
-
     End Sub
 
     ''' <summary>
